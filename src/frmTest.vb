@@ -457,7 +457,18 @@ Public Class frmTest
         LBDisp()
 
         ' Reveals the shown order in the PicA strip for two seconds, and the form does not respond
-        ' during the sleep.
+        ' during the sleep. The answer buttons are hidden first, so a click during the sleep is not
+        ' taken as a second answer to the same round.
+        btn1.Visible = False
+        btn2.Visible = False
+        btn3.Visible = False
+        btn4.Visible = False
+        btn5.Visible = False
+        btn6.Visible = False
+        btn7.Visible = False
+        btn8.Visible = False
+        btn9.Visible = False
+        btn10.Visible = False
         CorrectDisp(True)
         Pic1.Image = Nothing
         Application.DoEvents()
@@ -471,6 +482,8 @@ Public Class frmTest
         Label4.Visible = False
 
         Application.DoEvents()
+        ' A click on btnReturn during the sleep closes the form in DoEvents; no round follows.
+        If Me.IsDisposed Then Exit Sub
 
         MakeQuestion()
         ImNo = 1

@@ -169,7 +169,13 @@ Public Class GameTests
                 For Each kind In {1, 2}
                     Start(kind)
                     ToQuestion()
-                    Click("btn" & Answer()(1) Mod 10 + 1)
+                    ' The same button is clicked again during the two-second reveal.
+                    Dim wrong = "btn" & Answer()(1) Mod 10 + 1
+                    ThreadPool.QueueUserWorkItem(Sub()
+                                                     Thread.Sleep(500)
+                                                     F.BeginInvoke(New MethodInvoker(Sub() Click(wrong)))
+                                                 End Sub)
+                    Click(wrong)
                     Assert.Equal({"Label4", "PicA1"}, Shown)
                     Assert.Equal("0勝 1敗", Ctl("LB").Text)
                     Assert.False(Ctl("btn1").Visible)
@@ -240,6 +246,15 @@ Public Class GameTests
         Run(Sub()
                 Start()
                 Click("btnReturn")
+                Assert.True(F.IsDisposed)
+                ' Quit is clicked during the two-second reveal after an answer.
+                Start()
+                ToQuestion()
+                ThreadPool.QueueUserWorkItem(Sub()
+                                                 Thread.Sleep(500)
+                                                 F.BeginInvoke(New MethodInvoker(Sub() Click("btnReturn")))
+                                             End Sub)
+                Click("btn" & Answer()(1))
                 Assert.True(F.IsDisposed)
             End Sub)
     End Sub
