@@ -26,6 +26,15 @@ Public Class GameTests
         CType(Ctl(name), Button).PerformClick()
     End Sub
 
+    ''' <summary>Clicks the button half a second later from another thread, so that a click made
+    ''' while the form sleeps is taken when the form next handles its messages.</summary>
+    Private Sub ClickSoon(name As String)
+        ThreadPool.QueueUserWorkItem(Sub()
+                                         Thread.Sleep(500)
+                                         F.BeginInvoke(New MethodInvoker(Sub() Click(name)))
+                                     End Sub)
+    End Sub
+
     ''' <summary>Label5 holds "41" (position 4, kind 1) or "4-72" (position 4, picture 7, kind 2).
     ''' Returns the position, the right button and the kind.</summary>
     Private Function Answer() As Integer()
@@ -171,10 +180,7 @@ Public Class GameTests
                     ToQuestion()
                     ' The same button is clicked again during the two-second reveal.
                     Dim wrong = "btn" & Answer()(1) Mod 10 + 1
-                    ThreadPool.QueueUserWorkItem(Sub()
-                                                     Thread.Sleep(500)
-                                                     F.BeginInvoke(New MethodInvoker(Sub() Click(wrong)))
-                                                 End Sub)
+                    ClickSoon(wrong)
                     Click(wrong)
                     Assert.Equal({"Label4", "PicA1"}, Shown)
                     Assert.Equal("0勝 1敗", Ctl("LB").Text)
@@ -250,10 +256,7 @@ Public Class GameTests
                 ' Quit is clicked during the two-second reveal after an answer.
                 Start()
                 ToQuestion()
-                ThreadPool.QueueUserWorkItem(Sub()
-                                                 Thread.Sleep(500)
-                                                 F.BeginInvoke(New MethodInvoker(Sub() Click("btnReturn")))
-                                             End Sub)
+                ClickSoon("btnReturn")
                 Click("btn" & Answer()(1))
                 Assert.True(F.IsDisposed)
             End Sub)
