@@ -125,14 +125,14 @@ Public Class frmTest
     End Sub
 
     Private Sub MakeQuestion()
-        Dim ndm As System.Random
+        Dim rand As System.Random
         Dim A As Integer, i As Integer, j As Integer
         Dim SW As Boolean
 
-        ndm = New System.Random
+        rand = New System.Random
 
         ' Cat is 1 to 14, which matches the 140 images in Img at ten per category.
-        Cat = ndm.Next(0, 14) + 1 'Cat = Catogary
+        Cat = rand.Next(0, 14) + 1 'Cat = Catogary
         ' Order must be cleared first because the duplicate check below scans all ten slots, so
         ' values left from the previous round would wrongly reject new picks.
         For i = 1 To 10
@@ -143,7 +143,7 @@ Public Class frmTest
         ' Draws 1 to 10 and keeps only values not yet taken until all ten slots are filled, so
         ' Order(1) to Order(10) is always a permutation of 1 to 10.
         Do
-            A = ndm.Next(0, 10) + 1
+            A = rand.Next(0, 10) + 1
 
             SW = False
             For j = 1 To 10
@@ -161,7 +161,7 @@ Public Class frmTest
             End If
         Loop
         ' Correct is a position from 1 to 10.
-        Correct = ndm.Next(0, 10) + 1
+        Correct = rand.Next(0, 10) + 1
 
         PicA1.Image = Img.Images((Cat - 1) * 10 + Order(1) - 1)
         PicA2.Image = Img.Images((Cat - 1) * 10 + Order(2) - 1)
@@ -200,7 +200,7 @@ Public Class frmTest
 
         ' GameSw 1 asks for the position of a shown picture; GameSw 2 asks which picture appeared
         ' at position Correct.
-        GameSw = ndm.Next(0, 2) + 1
+        GameSw = rand.Next(0, 2) + 1
 
         ' The PicB strip is filled in category order, not display order, so its layout gives away
         ' nothing.
