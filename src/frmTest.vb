@@ -132,7 +132,7 @@ Public Class frmTest
         rand = New System.Random
 
         ' Cat is 1 to 14, which matches the 140 images in Img at ten per category.
-        Cat = rand.Next(0, 14) + 1 'Cat = Catogary
+        Cat = rand.Next(0, 14) + 1 'Cat = Category
         ' Order must be cleared first because the duplicate check below scans all ten slots, so
         ' values left from the previous round would wrongly reject new picks.
         For i = 1 To 10
