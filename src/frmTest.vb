@@ -311,12 +311,11 @@ Public Class frmTest
     End Sub
 
     Private Sub AnsProcess()
-        Dim WinD As Double, TtlD As Double
+        Dim TtlD As Double
 
         If GameSw = 1 Then
             If Ans = Correct Then
                 Win = Win + 1
-                WinD = Win
                 TtlD = Win + Lost
                 Label3.Visible = True
                 Label1.Visible = False
@@ -388,7 +387,6 @@ Public Class frmTest
             ' the answer is the picture number shown at position Correct, not the position.
             If Ans = Order(Correct) Then
                 Win = Win + 1
-                WinD = Win
                 TtlD = Win + Lost
                 Label3.Visible = True
                 Label1.Visible = False
