@@ -328,8 +328,7 @@ Public Class frmTest
                     CorrectDisp(True)
                     Pic1.Image = Nothing
                     Application.DoEvents()
-                    Dim stm As IO.Stream = My.Resources.complete
-                    Dim snds As New System.Media.SoundPlayer(stm)
+                    Dim snds As New System.Media.SoundPlayer(My.Resources.complete)
                     snds.Play()
                     snds.Dispose()
 
@@ -363,8 +362,7 @@ Public Class frmTest
                         Me.Close()
                     End If
                 Else
-                    Dim stm As IO.Stream = My.Resources.correct
-                    Dim snds As New System.Media.SoundPlayer(stm)
+                    Dim snds As New System.Media.SoundPlayer(My.Resources.correct)
                     snds.Play()
                     snds.Dispose()
                     NextGame()
@@ -376,8 +374,7 @@ Public Class frmTest
                 Label1.Visible = False
                 Label6.Visible = False
 
-                Dim stm As IO.Stream = My.Resources._ERROR
-                Dim snds As New System.Media.SoundPlayer(stm)
+                Dim snds As New System.Media.SoundPlayer(My.Resources._ERROR)
                 snds.Play()
                 snds.Dispose()
                 NextGame()
@@ -395,8 +392,7 @@ Public Class frmTest
                 If Win >= 10 And (Win / TtlD) >= 0.8 Then
                     Pic1.Image = Nothing
                     Application.DoEvents()
-                    Dim stm As IO.Stream = My.Resources.complete
-                    Dim snds As New System.Media.SoundPlayer(stm)
+                    Dim snds As New System.Media.SoundPlayer(My.Resources.complete)
                     snds.Play()
                     snds.Dispose()
 
@@ -429,8 +425,7 @@ Public Class frmTest
                         Me.Close()
                     End If
                 Else
-                    Dim stm As IO.Stream = My.Resources.correct
-                    Dim snds As New System.Media.SoundPlayer(stm)
+                    Dim snds As New System.Media.SoundPlayer(My.Resources.correct)
                     snds.Play()
                     snds.Dispose()
                     NextGame()
@@ -441,8 +436,7 @@ Public Class frmTest
                 Label4.Visible = True
                 Label1.Visible = False
                 Label6.Visible = False
-                Dim stm As IO.Stream = My.Resources._ERROR
-                Dim snds As New System.Media.SoundPlayer(stm)
+                Dim snds As New System.Media.SoundPlayer(My.Resources._ERROR)
                 snds.Play()
                 snds.Dispose()
                 NextGame()
